@@ -27,4 +27,9 @@ Partial Public Class Consultas
     Protected WithEvents GridView1 As Global.System.Web.UI.WebControls.GridView
     Protected WithEvents SqlDataSource1 As Global.System.Web.UI.WebControls.SqlDataSource
     Protected WithEvents Button2 As Global.System.Web.UI.WebControls.Button
+    Public Shadows ReadOnly Property Master() As Site
+        Get
+            Return CType(MyBase.Master, Site)
+        End Get
+    End Property
 End Class

@@ -21,4 +21,9 @@ Partial Public Class GestionaIndices
     Protected WithEvents TextBox2 As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents Label9 As Global.System.Web.UI.WebControls.Label
     Protected WithEvents TextBox3 As Global.System.Web.UI.WebControls.TextBox
+    Public Shadows ReadOnly Property Master() As Site
+        Get
+            Return CType(MyBase.Master, Site)
+        End Get
+    End Property
 End Class
